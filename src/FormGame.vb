@@ -39,6 +39,11 @@ Public Class FormGame
             Me.Close() 'Close form
         End Try
     End Sub 'FormGame_Load
+    Private Sub FormGame_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If PictureBoxImage.Image IsNot Nothing Then
+            PictureBoxImage.Image.Dispose() 'Release the image file
+        End If
+    End Sub 'FormGame_FormClosed
 
     Private Sub ClickHandler(ByVal sender As Object, ByVal e As EventArgs)
         Dim label As Label = CType(sender, Label)

@@ -31,8 +31,9 @@ Public Class FormOptions
     End Sub
 
     Private Sub ButtonStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStart.Click
-        Dim formGame As New FormGame
-        formGame.ShowDialog(Me)
+        Using formGame As New FormGame
+            formGame.ShowDialog(Me)
+        End Using
     End Sub
 #End Region
 
