@@ -31,9 +31,8 @@ Public Class FormGame
                 AddHandler label.MouseLeave, AddressOf MouseLeaveHandler
             Next column
         Next row
-        Dim File As String = My.Settings.ImageFilePath
         Try
-            PictureBoxImage.Image = Image.FromFile(File) 'Load image into picture box
+            PictureBoxImage.Image = Image.FromFile(My.Settings.ImageFilePath) 'Load image into picture box
         Catch ex As Exception
             MsgBox("Error loading image: " & ex.Message, MsgBoxStyle.Exclamation)
             Me.Close() 'Close form
